@@ -1,0 +1,44 @@
+' The jobs of Form1, run on the Form1 that the program itself creates (My.Forms.Form1).
+Public Class Form1Tests
+    Implements IDisposable
+
+    Private Shared ReadOnly PoolNumbers As Integer() = {1, 2, 3, 4, 5, 6, 11, 12, 13, 14, 15, 16, 21, 22, 23, 24, 25, 26,
+        31, 32, 33, 34, 35, 36, 37, 41, 42, 43, 44, 45, 46, 47, 51, 52, 53, 54, 55, 56, 57, 58, 59}
+
+    Private ReadOnly form As WindowsApplication1.Form1
+
+    Public Sub New()
+        form = WindowsApplication1.My.MyProject.Forms.Form1
+        form.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        WindowsApplication1.My.MyProject.Forms.Form1 = Nothing
+    End Sub
+
+    Private Function Box(number As Integer) As PictureBox
+        Return CType(form.Controls("PictureBox" & number), PictureBox)
+    End Function
+
+    Private Function Pool(numbers As IEnumerable(Of Integer)) As List(Of Image)
+        Return numbers.Select(Function(n) Box(n).Image).ToList()
+    End Function
+
+    Private Function Slots() As Image()
+        Return Enumerable.Range(81, 6).Select(Function(n) Box(n).Image).ToArray()
+    End Function
+
+    Private Sub DoubleClickPouch()
+        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).
+            Invoke(form.PictureBox71, {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub StartShowsEveryDollThePouchTheIconAndSixEmptySlots()
+        Assert.Equal("인형뽑기2", form.Text)
+        Assert.All(Pool(PoolNumbers), Sub(image) Assert.NotNull(image))
+        Assert.NotNull(form.PictureBox71.Image)
+        Assert.NotNull(form.Icon)
+        Assert.All(Slots(), Sub(image) Assert.Null(image))
+    End Sub
+End Class
