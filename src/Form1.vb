@@ -24,8 +24,8 @@ Public Class Form1
 
     End Sub
     ''' <summary>
-    ''' Double-clicking the pouch PictureBox71 fills the slot chosen by move1 with the Image of one
-    ''' pool box, then advances move1. The pool runs PictureBox1 to 6, 11 to 16, 21 to 26, 31 to 37,
+    ''' Double-clicking the pouch PictureBox71 advances move1, then fills the slot it names with the
+    ''' Image of one pool box. The pool runs PictureBox1 to 6, 11 to 16, 21 to 26, 31 to 37,
     ''' 41 to 47 and 51 to 59, laid out as six rows from top to bottom.
     ''' </summary>
     Private Sub PictureBox71_DoubleClick(sender As Object, e As EventArgs) Handles PictureBox71.DoubleClick
@@ -51,9 +51,10 @@ Public Class Form1
         ' 98.
         a = VScrollBar1.Value
 
-        ' Only move1 values 1 to 6 match, and they fill PictureBox81 to PictureBox86. move1 is 0
-        ' at start and after Button1, so that double-click draws nothing and only moves on to slot
-        ' 1. Values of 7 or more also draw nothing, so the slots stay as they are until Button1.
+        ' move1 is 0 at start and after Button1, so double-click n fills slot n. Only move1 values 1
+        ' to 6 match, and they fill PictureBox81 to PictureBox86. Values of 7 or more draw nothing,
+        ' so the slots stay as they are until Button1. move1 has no upper limit.
+        move1 = move1 + 1
         Select Case move1
 
             ' The tests run in order and the first one that passes picks the doll, so earlier
@@ -587,16 +588,11 @@ Public Class Form1
                     PictureBox86.Image = PictureBox59.Image
                 End If
         End Select
-
-        ' This runs even when nothing was drawn, and move1 has no upper limit. Button1 is the only
-        ' place that sets it back.
-        move1 = move1 + 1
     End Sub
 
     ''' <summary>
     ''' Sets all six slots to PictureBox72's image, which the designer never assigns, and puts move1
-    ''' back to 0. The next double-click then draws nothing, and the one after that fills
-    ''' PictureBox81.
+    ''' back to 0. The next double-click then fills PictureBox81.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 

@@ -41,4 +41,31 @@ Public Class Form1Tests
         Assert.NotNull(form.Icon)
         Assert.All(Slots(), Sub(image) Assert.Null(image))
     End Sub
+
+    <Fact>
+    Public Sub EachDoubleClickFillsTheNextSlotUntilAllSixAreFull()
+        Dim dolls = Pool(PoolNumbers)
+        DoubleClickPouch()
+        Assert.Contains(Slots()(0), dolls)
+        Assert.All(Slots().Skip(1), Sub(image) Assert.Null(image))
+        For n = 2 To 6
+            DoubleClickPouch()
+        Next
+        Dim full = Slots()
+        Assert.All(full, Sub(image) Assert.Contains(image, dolls))
+        DoubleClickPouch()
+        Assert.Equal(full, Slots())
+    End Sub
+
+    <Fact>
+    Public Sub OneMoreEmptiesTheSlotsAndTheNextDrawFillsTheFirst()
+        For n = 1 To 7
+            DoubleClickPouch()
+        Next
+        form.Button1.PerformClick()
+        Assert.All(Slots(), Sub(image) Assert.Null(image))
+        DoubleClickPouch()
+        Assert.NotNull(Slots()(0))
+        Assert.All(Slots().Skip(1), Sub(image) Assert.Null(image))
+    End Sub
 End Class
