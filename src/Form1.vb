@@ -95,7 +95,7 @@ Public Class Form1
                     PictureBox81.Image = PictureBox14.Image
                 ElseIf Int(Rnd() * 100 - 1) <= 23 - a + time1 Then
                     PictureBox81.Image = PictureBox15.Image
-                ElseIf Int(Rnd() * 100 - 1) <= 17 + time1 Then
+                ElseIf Int(Rnd() * 100 - 1) <= 23 - a + time1 Then
                     PictureBox81.Image = PictureBox16.Image
                 ElseIf Int(Rnd() * 100 - 1) <= 17 + time1 Then
                     PictureBox81.Image = PictureBox21.Image
@@ -552,7 +552,7 @@ Public Class Form1
                     PictureBox86.Image = PictureBox35.Image
                 ElseIf Int(Rnd() * 100 - 1) <= 7 + a + time1 Then
                     PictureBox86.Image = PictureBox36.Image
-                ElseIf Int(Rnd() * 100 - 1) <= 5 + a + time1 Then
+                ElseIf Int(Rnd() * 100 - 1) <= 7 + a + time1 Then
                     PictureBox86.Image = PictureBox37.Image
                 ElseIf Int(Rnd() * 100 - 1) <= 5 + a + time1 Then
                     PictureBox86.Image = PictureBox41.Image

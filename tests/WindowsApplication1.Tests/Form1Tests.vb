@@ -33,6 +33,32 @@ Public Class Form1Tests
             Invoke(form.PictureBox71, {EventArgs.Empty})
     End Sub
 
+    Private Sub Tick(times As Integer)
+        For n = 1 To times
+            GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).
+                Invoke(form.Timer1, {EventArgs.Empty})
+        Next
+    End Sub
+
+    ' Draws 50 rounds of six with the slider at sliderValue, Timer1 ticking ticksBefore times
+    ' before each draw, and returns the share of tier-1 dolls among them. Rnd is seeded first.
+    Private Function TierOneShare(sliderValue As Integer, ticksBefore As Integer) As Double
+        Rnd(-1)
+        Randomize(7)
+        form.VScrollBar1.Value = sliderValue
+        Dim tierOne = Pool({1, 2, 3, 4, 5, 6})
+        Dim hits = 0
+        For round = 1 To 50
+            For n = 1 To 6
+                Tick(ticksBefore)
+                DoubleClickPouch()
+            Next
+            hits += Slots().Count(Function(image) tierOne.Contains(image))
+            form.Button1.PerformClick()
+        Next
+        Return hits / 300
+    End Function
+
     <Fact>
     Public Sub StartShowsEveryDollThePouchTheIconAndSixEmptySlots()
         Assert.Equal("인형뽑기2", form.Text)
@@ -67,5 +93,22 @@ Public Class Form1Tests
         DoubleClickPouch()
         Assert.NotNull(Slots()(0))
         Assert.All(Slots().Skip(1), Sub(image) Assert.Null(image))
+    End Sub
+
+    <Fact>
+    Public Sub TheSliderMovesTheOddsAwayFromTierOne()
+        Assert.InRange(TierOneShare(0, 0), 0.86, 1.0)
+        Assert.InRange(TierOneShare(19, 0), 0.55, 0.8)
+    End Sub
+
+    <Fact>
+    Public Sub Timer1TicksEnterTheOdds()
+        ' 31 ticks and the draw's own step take time1 once round its 32 values, so each draw
+        ' sees the same time1: 0 from the start, 31 after 31 more ticks.
+        Dim atZero = TierOneShare(19, 31)
+        Tick(31)
+        Dim atThirtyOne = TierOneShare(19, 31)
+        Assert.InRange(atZero, 0.1, 0.45)
+        Assert.InRange(atThirtyOne, 0.8, 1.0)
     End Sub
 End Class
