@@ -7,7 +7,10 @@ Public Class Form1Tests
 
     Private ReadOnly form As WindowsApplication1.Form1
 
+    ' Rnd is seeded first, so every test draws the same dolls.
     Public Sub New()
+        Rnd(-1)
+        Randomize(7)
         form = WindowsApplication1.My.MyProject.Forms.Form1
         form.Show()
     End Sub
@@ -41,10 +44,8 @@ Public Class Form1Tests
     End Sub
 
     ' Draws 50 rounds of six with the slider at sliderValue, Timer1 ticking ticksBefore times
-    ' before each draw, and returns the share of tier-1 dolls among them. Rnd is seeded first.
+    ' before each draw, and returns the share of tier-1 dolls among them.
     Private Function TierOneShare(sliderValue As Integer, ticksBefore As Integer) As Double
-        Rnd(-1)
-        Randomize(7)
         form.VScrollBar1.Value = sliderValue
         Dim tierOne = Pool({1, 2, 3, 4, 5, 6})
         Dim hits = 0
