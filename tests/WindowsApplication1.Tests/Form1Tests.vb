@@ -103,6 +103,22 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub PictureBox16HasTheSameOddsInSlotOneAsInSlotTwo()
+        ' With the third row's threshold in slot 1, slider 19 and time1 0 give it three times the share.
+        form.VScrollBar1.Value = 19
+        Dim hits = {0, 0}
+        For round = 1 To 1000
+            For n = 0 To 1
+                Tick(31)
+                DoubleClickPouch()
+                If Slots()(n) Is form.PictureBox16.Image Then hits(n) += 1
+            Next
+            form.Button1.PerformClick()
+        Next
+        Assert.InRange(hits(0) - hits(1), -30, 30)
+    End Sub
+
+    <Fact>
     Public Sub Timer1TicksEnterTheOdds()
         ' 31 ticks and the draw's own step take time1 once round its 32 values, so each draw
         ' sees the same time1: 0 from the start, 31 after 31 more ticks.
