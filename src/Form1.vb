@@ -9,7 +9,7 @@ Public Class Form1
     ''' added to every threshold in the draw.
     ''' </summary>
     Dim time1 As Integer
-    Private Sub PictureBox13_Click(sender As Object, e As EventArgs) Handles PictureBox47.Click
+    Private Sub PictureBox47_Click(sender As Object, e As EventArgs) Handles PictureBox47.Click
     End Sub
 
     Private Sub PictureBox71_Click(sender As Object, e As EventArgs) Handles PictureBox71.Click
@@ -631,7 +631,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub PictureBox21_Click(sender As Object, e As EventArgs) Handles PictureBox11.Click
+    Private Sub PictureBox11_Click(sender As Object, e As EventArgs) Handles PictureBox11.Click
 
     End Sub
 
